@@ -1,0 +1,31 @@
+Public Class Form1
+    Private Sub btnCalibrar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCalibrar.Click
+        ' Each click builds a fresh cubagem, so this form holds nothing from an earlier click.
+        Dim c As New Cubagem.cubagem
+        c.calibrar()
+    End Sub
+
+    Private Sub btnEstaCalibrado_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEstaCalibrado.Click
+        Dim c As New Cubagem.cubagem
+        lblCalibrado.Text = c.estaCalibrado
+    End Sub
+
+    Private Sub btnPeso_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPeso.Click
+        Dim c As New Cubagem.cubagem
+        lblPeso.Text = c.requisitaPeso
+    End Sub
+
+    Private Sub btnMedida_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnMedida.Click
+        Dim c As New Cubagem.cubagem
+        Dim med As New Cubagem.cubagemMedida
+        med = c.requisitaMedidas()
+        lblEhValido.Text = med.EhValido
+        ' When the reading is not valid, the three dimension labels keep whatever an earlier
+        ' reading left in them.
+        If med.EhValido = True Then
+            lblAltura.Text = med.Altura
+            lblLargura.Text = med.Largura
+            lblComprimento.Text = med.Comprimento
+        End If
+    End Sub
+End Class
