@@ -175,7 +175,7 @@ Public Class Form1
         ' goes to txtRetorno, nothing is stored, and the method returns without an exception.
         If manual = True Then
             Dim oCubagem As New Cubagem.cubagem
-            If Not New cubagem().estaCalibrado() Then
+            If Not oCubagem.estaCalibrado() Then
                 txtRetorno.Text = "Favor calibrar equipamento!"
                 Exit Sub
             End If

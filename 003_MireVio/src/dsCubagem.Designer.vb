@@ -973,3 +973,17 @@ Public Class dsCubagem
         End Property
     End Class
 End Class
+
+Namespace dsCubagemTableAdapters
+    
+    '''<summary>
+    '''The grid's table adapter as the form designer creates it; the form fills the grid itself (CarregarGrid).
+    '''</summary>
+    <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     Global.System.ComponentModel.ToolboxItem(true)>  _
+    Partial Public Class getMaquinaCubagemTableAdapter
+        Inherits Global.System.ComponentModel.Component
+        
+        Public Property ClearBeforeFill() As Boolean
+    End Class
+End Namespace
