@@ -112,17 +112,13 @@ def escrever_valor(tipo_info, valor):
     raise ValueError("tipo %#x" % tipo)
 
 
-def numero(valor):
-    return "%g" % valor
-
-
 def incluir(p):
-    """Stored_Incluir_Maquina_Cubagem: stores a row and answers the output parameters."""
+    """Stored_Incluir_Maquina_Cubagem: stores a row and answers the output parameters (no result rows)."""
     cubagem = p["altura"] * p["comprimento"] * p["largura"]
+    medidas = "%g x %g x %g" % (p["altura"], p["comprimento"], p["largura"])
+    msg = "Volume %s gravado: peso %g, %s" % (p["codbar"], p["peso"], medidas)
     with trava:
         seq = len(linhas) + 1
-        msg = "Volume %s gravado: peso %s, %s x %s x %s" % (
-            p["codbar"], numero(p["peso"]), numero(p["altura"]), numero(p["comprimento"]), numero(p["largura"]))
         linha = dict(seq=seq, dt_inclusao=datetime.datetime.now(), matricula=p["matricula"], codBar=p["codbar"],
                      peso=p["peso"], altura=p["altura"], comprimento=p["comprimento"], largura=p["largura"],
                      volumes=p["volumes"], msg=msg, cubagem=cubagem)
@@ -131,12 +127,11 @@ def incluir(p):
         "TELREBEX - volume %d" % seq,
         "Codigo de barras: %s" % linha["codBar"],
         "Matricula: %s" % linha["matricula"],
-        "Peso: %s" % numero(linha["peso"]),
-        "Altura x Comprimento x Largura: %s x %s x %s" % (
-            numero(linha["altura"]), numero(linha["comprimento"]), numero(linha["largura"])),
-        "Cubagem: %s" % numero(cubagem),
+        "Peso: %g" % linha["peso"],
+        "Altura x Comprimento x Largura: %s" % medidas,
+        "Cubagem: %g" % cubagem,
         "Volumes: %d" % linha["volumes"]])
-    return dict(retmsg=msg, retcubagem=cubagem, retetiqueta=etiqueta, retporta=PORTA_ETIQUETA)
+    return b"", dict(retmsg=msg, retcubagem=cubagem, retetiqueta=etiqueta, retporta=PORTA_ETIQUETA)
 
 
 NVARCHAR = (0xE7, struct.pack("<H", 8000) + COLLATION)
@@ -148,7 +143,7 @@ COLUNAS = [("seq", INT), ("matricula", NVARCHAR), ("codBar", NVARCHAR), ("peso",
 
 
 def listar(p):
-    """getMaquinaCubagem @codBar: the stored rows of that barcode."""
+    """getMaquinaCubagem @codBar: the stored rows of that barcode (no output parameters)."""
     with trava:
         achadas = [linha for linha in linhas if linha["codBar"] == p["codbar"]]
     saida = bytes([0x81]) + struct.pack("<H", len(COLUNAS))
@@ -156,7 +151,7 @@ def listar(p):
         saida += struct.pack("<IH", 0, 1) + bytes([tipo_info[0]]) + tipo_info[1] + b_varchar(nome)
     for linha in achadas:
         saida += b"\xd1" + b"".join(escrever_valor(tipo_info, linha[nome]) for nome, tipo_info in COLUNAS)
-    return saida + done(0xFF, 0x10, 0xC1, len(achadas))
+    return saida + done(0xFF, 0x10, 0xC1, len(achadas)), {}
 
 
 PROCEDIMENTOS = {"stored_incluir_maquina_cubagem": incluir, "getmaquinacubagem": listar}
@@ -184,15 +179,13 @@ def rpc(dados):
     if procedimento is None:
         return erro("Procedimento desconhecido: %s" % nome) + done(0xFE, 2)
     try:
-        resultado = procedimento(parametros)
+        saida, valores = procedimento(parametros)
     except (KeyError, TypeError) as e:
         return erro("Parâmetro faltando ou inválido em %s: %s" % (nome, e)) + done(0xFE, 2)
-    saida = resultado if isinstance(resultado, bytes) else b""
     saida += bytes([0x79]) + struct.pack("<i", 0)
     for ordem, nome_parametro, chave, tipo_info in saidas:
-        valor = resultado.get(chave) if isinstance(resultado, dict) else None
         saida += (b"\xac" + struct.pack("<H", ordem) + b_varchar(nome_parametro) + b"\x01" + struct.pack("<IH", 0, 1)
-                  + bytes([tipo_info[0]]) + tipo_info[1] + escrever_valor(tipo_info, valor))
+                  + bytes([tipo_info[0]]) + tipo_info[1] + escrever_valor(tipo_info, valores.get(chave)))
     return saida + done(0xFE)
 
 
