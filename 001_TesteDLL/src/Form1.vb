@@ -1,24 +1,28 @@
 Public Class Form1
     Private Sub btnCalibrar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCalibrar.Click
         ' Each click builds a fresh cubagem, so this form holds nothing from an earlier click.
-        Dim c As New Cubagem.cubagem
-        c.calibrar()
+        Using c As New Cubagem.cubagem
+            c.calibrar()
+        End Using
     End Sub
 
     Private Sub btnEstaCalibrado_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEstaCalibrado.Click
-        Dim c As New Cubagem.cubagem
-        lblCalibrado.Text = c.estaCalibrado
+        Using c As New Cubagem.cubagem
+            lblCalibrado.Text = c.estaCalibrado
+        End Using
     End Sub
 
     Private Sub btnPeso_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPeso.Click
-        Dim c As New Cubagem.cubagem
-        lblPeso.Text = c.requisitaPeso
+        Using c As New Cubagem.cubagem
+            lblPeso.Text = c.requisitaPeso
+        End Using
     End Sub
 
     Private Sub btnMedida_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnMedida.Click
-        Dim c As New Cubagem.cubagem
         Dim med As New Cubagem.cubagemMedida
-        med = c.requisitaMedidas()
+        Using c As New Cubagem.cubagem
+            med = c.requisitaMedidas()
+        End Using
         lblEhValido.Text = med.EhValido
         ' When the reading is not valid, the three dimension labels keep whatever an earlier
         ' reading left in them.

@@ -78,6 +78,12 @@ namespace Cubagem
                     System.Threading.Thread.Sleep(50);
                     calibrar();
                 }
+                else
+                {
+                    // After the last retry fails, the caller is told instead of believing the
+                    // calibration was requested.
+                    throw;
+                }
             }
             finally
             {
@@ -171,6 +177,8 @@ namespace Cubagem
             }
             catch (Exception e)
             {
+                // A row that failed to parse may have left the result marked valid or partly filled.
+                medidas = new cubagemMedida();
                 if (con.State != ConnectionState.Closed) { con.Close(); }
                 if (repete < 3)
                 {

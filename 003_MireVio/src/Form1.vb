@@ -13,18 +13,21 @@ Public Class Form1
     Dim manual As Boolean = False
 
     Private Sub btnCalibrar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCalibrar.Click
-        Dim oCubagem As New Cubagem.cubagem
-        oCubagem.calibrar()
+        Using oCubagem As New Cubagem.cubagem
+            oCubagem.calibrar()
+        End Using
     End Sub
 
     Private Sub btnEstaCalibrado_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEstaCalibrado.Click
-        Dim oCubagem As New Cubagem.cubagem
-        txtRetorno.Text = oCubagem.estaCalibrado()
+        Using oCubagem As New Cubagem.cubagem
+            txtRetorno.Text = oCubagem.estaCalibrado()
+        End Using
     End Sub
 
     Private Sub btnPeso_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPeso.Click
-        Dim oCubagem As New Cubagem.cubagem
-        lblPeso.Text = oCubagem.requisitaPeso()
+        Using oCubagem As New Cubagem.cubagem
+            lblPeso.Text = oCubagem.requisitaPeso()
+        End Using
     End Sub
 
     ''' <summary>
@@ -32,9 +35,10 @@ Public Class Form1
     ''' they held.
     ''' </summary>
     Private Sub btnMedida_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnMedida.Click
-        Dim oCubagem As New Cubagem.cubagem
         Dim Medida As New Cubagem.cubagemMedida
-        Medida = oCubagem.requisitaMedidas()
+        Using oCubagem As New Cubagem.cubagem
+            Medida = oCubagem.requisitaMedidas()
+        End Using
         lblEhValido.Text = Medida.EhValido
         If (Medida.EhValido) Then
             lblAltura.Text = Medida.Altura
@@ -52,9 +56,8 @@ Public Class Form1
 
         strHostName = Dns.GetHostName
         myHostEntry = Dns.GetHostEntry(strHostName)
-        ' Needs at least two addresses for this host; the second one is shown and later sent as
-        ' @IP_Maquina_Cubagem.
-        strIPAddress = myHostEntry.AddressList.GetValue(1).ToString
+        ' The host's second address, or its only one, is shown and later sent as @IP_Maquina_Cubagem.
+        strIPAddress = myHostEntry.AddressList.GetValue(Math.Min(1, myHostEntry.AddressList.Length - 1)).ToString
 
         lblIP.Text = strIPAddress
 
@@ -174,11 +177,12 @@ Public Class Form1
         ' Only manual entries need the machine to report itself calibrated. Otherwise the message
         ' goes to txtRetorno, nothing is stored, and the method returns without an exception.
         If manual = True Then
-            Dim oCubagem As New Cubagem.cubagem
-            If Not oCubagem.estaCalibrado() Then
-                txtRetorno.Text = "Favor calibrar equipamento!"
-                Exit Sub
-            End If
+            Using oCubagem As New Cubagem.cubagem
+                If Not oCubagem.estaCalibrado() Then
+                    txtRetorno.Text = "Favor calibrar equipamento!"
+                    Exit Sub
+                End If
+            End Using
         End If
 
         pm_matricula = New SqlParameter("@matricula", txtMatricula.Text)
@@ -278,8 +282,8 @@ Public Class Form1
         sw.Write(etiqueta)
         sw.Close()
 
-        ' Faz a execução do Batch para a impressão
-        Shell("C:\MaquinaCubagem\Etiqueta.bat", AppWinStyle.MinimizedFocus, False)
+        ' Faz a execução do Batch para a impressão, na porta que o procedimento indicou
+        Shell("C:\MaquinaCubagem\Etiqueta.bat " & porta, AppWinStyle.MinimizedFocus, False)
     End Sub
 
     Private Sub txtVolumes_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtVolumes.KeyPress

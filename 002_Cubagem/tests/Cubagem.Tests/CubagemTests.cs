@@ -82,11 +82,19 @@ namespace Cubagem.Tests
         }
 
         [Fact]
-        public void RequisitaMedidasIsInvalidForAnOlderReading()
+        public void RequisitaMedidasIsInvalidForAnOlderOrIncompleteReading()
         {
             Sql("INSERT INTO TbServiceInt (vlAltura, vlLargura, vlComprimento, dtMedida) VALUES (1, 2, 3, @antes)", 5);
+            var c = new cubagem();
 
-            cubagemMedida medida = new cubagem().requisitaMedidas();
+            cubagemMedida medida = c.requisitaMedidas();
+
+            Assert.False(medida.EhValido);
+            Assert.Equal(new[] { 0d, 0, 0 }, new[] { medida.Altura, medida.Largura, medida.Comprimento });
+
+            Sql("INSERT INTO TbServiceInt (vlAltura, dtMedida) VALUES (4, @antes)", 1);
+
+            medida = c.requisitaMedidas();
 
             Assert.False(medida.EhValido);
             Assert.Equal(new[] { 0d, 0, 0 }, new[] { medida.Altura, medida.Largura, medida.Comprimento });
@@ -116,7 +124,7 @@ namespace Cubagem.Tests
         }
 
         [Fact]
-        public void AReadThatKeepsFailingEndsInFalseOrTheInvalidResultAfterItsRetries()
+        public void ACallThatKeepsFailingEndsInFalseTheInvalidResultOrAnExceptionAfterItsRetries()
         {
             Sql("DROP TABLE TbServiceInt");
             var c = new cubagem();
@@ -127,7 +135,7 @@ namespace Cubagem.Tests
             Assert.True(relogio.ElapsedMilliseconds >= 150, "three retries, 50 ms apart");
             Assert.False(c.requisitaMedidas().EhValido);
             Assert.Equal(0d, c.requisitaPeso());
-            c.calibrar();
+            Assert.ThrowsAny<Exception>(() => c.calibrar());
         }
     }
 }

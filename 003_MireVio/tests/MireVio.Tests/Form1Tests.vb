@@ -40,12 +40,36 @@ Public Class Form1Tests
                 Select String.Join(";", From celula As DataGridViewCell In linha.Cells Where Not fora.Contains(celula.OwningColumn) Select celula.Value)).ToArray()
     End Function
 
+    ''' <summary>Runs ip, inside the network stand-in, and gives its output.</summary>
+    Private Shared Function Ip(ByVal argumentos As String) As String
+        Using p As Process = Process.Start(New ProcessStartInfo("ip", argumentos) With {.UseShellExecute = False, .RedirectStandardOutput = True})
+            Dim saida As String = p.StandardOutput.ReadToEnd()
+            p.WaitForExit()
+            Assert.Equal(0, p.ExitCode)
+            Return saida
+        End Using
+    End Function
+
     <Fact>
-    Public Sub LoadShowsTheHostNameAndItsSecondAddress()
+    Public Sub LoadShowsTheHostNameAndItsSecondAddressOrItsOnlyOne()
         Dim entrada As IPHostEntry = Dns.GetHostEntry(Dns.GetHostName())
 
         Assert.Equal(entrada.HostName, form.lblHost.Text)
         Assert.Equal(entrada.AddressList(1).ToString(), form.lblIP.Text)
+
+        ' "3: cub123b    inet 192.168.77.3/24 ...": the second address is taken off its interface while another
+        ' window loads.
+        Dim campos As String() = Ip("-o addr show to " & entrada.AddressList(1).ToString()).Split({" "c}, StringSplitOptions.RemoveEmptyEntries)
+        Dim segundo As String = campos(3) & " dev " & campos(1)
+        Ip("addr del " & segundo)
+        Try
+            Using outro As New MireVio.Form1()
+                outro.Show()
+                Assert.Equal(entrada.AddressList(0).ToString(), outro.lblIP.Text)
+            End Using
+        Finally
+            Ip("addr add " & segundo)
+        End Try
     End Sub
 
     <Fact>
