@@ -2,7 +2,12 @@ Public Class Form1
     Private Sub btnCalibrar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCalibrar.Click
         ' Each click builds a fresh cubagem, so this form holds nothing from an earlier click.
         Using c As New Cubagem.cubagem
-            c.calibrar()
+            ' A request that still fails after the library's retries is shown, not taken as made.
+            Try
+                c.calibrar()
+            Catch ex As Exception
+                MessageBox.Show(ex.Message)
+            End Try
         End Using
     End Sub
 

@@ -14,7 +14,12 @@ Public Class Form1
 
     Private Sub btnCalibrar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCalibrar.Click
         Using oCubagem As New Cubagem.cubagem
-            oCubagem.calibrar()
+            ' A request that still fails after the library's retries is shown, not taken as made.
+            Try
+                oCubagem.calibrar()
+            Catch ex As Exception
+                MessageBox.Show(ex.Message)
+            End Try
         End Using
     End Sub
 
