@@ -73,7 +73,7 @@ Partial Class Form1
         Me.lblTotal = New System.Windows.Forms.Label()
         Me.btnManual = New System.Windows.Forms.Button()
         Me.gbManual = New System.Windows.Forms.GroupBox()
-        Me.Button2 = New System.Windows.Forms.Button()
+        Me.btnCancelarManual = New System.Windows.Forms.Button()
         Me.btnOKManual = New System.Windows.Forms.Button()
         Me.Label14 = New System.Windows.Forms.Label()
         Me.txtLarguraManual = New System.Windows.Forms.TextBox()
@@ -497,7 +497,7 @@ Partial Class Form1
         '
         'gbManual
         '
-        Me.gbManual.Controls.Add(Me.Button2)
+        Me.gbManual.Controls.Add(Me.btnCancelarManual)
         Me.gbManual.Controls.Add(Me.btnOKManual)
         Me.gbManual.Controls.Add(Me.Label14)
         Me.gbManual.Controls.Add(Me.txtLarguraManual)
@@ -519,15 +519,15 @@ Partial Class Form1
         Me.gbManual.Text = "Manual"
         Me.gbManual.Visible = False
         '
-        'Button2
+        'btnCancelarManual
         '
-        Me.Button2.Font = New System.Drawing.Font("Microsoft Sans Serif", 22.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Button2.Location = New System.Drawing.Point(352, 369)
-        Me.Button2.Name = "Button2"
-        Me.Button2.Size = New System.Drawing.Size(228, 55)
-        Me.Button2.TabIndex = 33
-        Me.Button2.Text = "&Cancelar"
-        Me.Button2.UseVisualStyleBackColor = True
+        Me.btnCancelarManual.Font = New System.Drawing.Font("Microsoft Sans Serif", 22.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btnCancelarManual.Location = New System.Drawing.Point(352, 369)
+        Me.btnCancelarManual.Name = "btnCancelarManual"
+        Me.btnCancelarManual.Size = New System.Drawing.Size(228, 55)
+        Me.btnCancelarManual.TabIndex = 33
+        Me.btnCancelarManual.Text = "&Cancelar"
+        Me.btnCancelarManual.UseVisualStyleBackColor = True
         '
         'btnOKManual
         '
@@ -795,7 +795,7 @@ Partial Class Form1
     Friend WithEvents txtCodBarrasManual As System.Windows.Forms.TextBox
     Friend WithEvents Label10 As System.Windows.Forms.Label
     Friend WithEvents txtMatriculaManual As System.Windows.Forms.TextBox
-    Friend WithEvents Button2 As System.Windows.Forms.Button
+    Friend WithEvents btnCancelarManual As System.Windows.Forms.Button
     Friend WithEvents btnOKManual As System.Windows.Forms.Button
     Friend WithEvents Label14 As System.Windows.Forms.Label
     Friend WithEvents txtLarguraManual As System.Windows.Forms.TextBox

@@ -370,7 +370,7 @@ Public Class Form1
         txtCodBarrasManual.Focus()
     End Sub
 
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+    Private Sub btnCancelarManual_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancelarManual.Click
         txtMatricula.Enabled = True
         txtCodBarras.Enabled = True
         btnManual.Enabled = True
@@ -391,7 +391,7 @@ Public Class Form1
     ''' Copies the typed values into the same fields the scan path fills, so ArmazenarNoBanco reads
     ''' both paths alike. Because manual is True during the store, the calibration check applies.
     ''' </summary>
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOKManual.Click
+    Private Sub btnOKManual_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOKManual.Click
         txtMatricula.Enabled = True
         txtCodBarras.Enabled = True
         btnManual.Enabled = True

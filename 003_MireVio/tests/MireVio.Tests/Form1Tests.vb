@@ -146,7 +146,7 @@ Public Class Form1Tests
         form.btnManual.PerformClick()
         Assert.True(form.gbManual.Visible)
 
-        form.Button2.PerformClick()
+        form.btnCancelarManual.PerformClick()
 
         Assert.False(form.gbManual.Visible)
         Assert.True(form.txtCodBarras.Enabled And form.btnManual.Enabled)
