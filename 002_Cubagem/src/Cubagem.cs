@@ -25,20 +25,20 @@ namespace Cubagem
             try
             {
                 con = new OleDbConnection();
-                string stringcoon = "";
+                string stringConexao = "";
                 string caminho = System.Environment.GetEnvironmentVariable("windir");
 
                 caminho += "/cubagem.txt";
 
                 using (System.IO.StreamReader arquivo = new System.IO.StreamReader(caminho))
                 {
-                    stringcoon = arquivo.ReadToEnd();
-                    stringcoon = stringcoon + ";Mode=Read";
+                    stringConexao = arquivo.ReadToEnd();
+                    stringConexao = stringConexao + ";Mode=Read";
                     arquivo.Close();
                 }
-                con.ConnectionString = stringcoon;
+                con.ConnectionString = stringConexao;
             }
-            catch (Exception e)
+            catch (Exception)
             {
                 throw new Exception("Banco de dados não encontrado!");
             }
@@ -67,7 +67,7 @@ namespace Cubagem
 
                 con.Close();
             }
-            catch (Exception e)
+            catch (Exception)
             {
                 // Each method retries up to three more times, 50 ms apart, by calling itself;
                 // repete counts the attempts.
@@ -120,7 +120,7 @@ namespace Cubagem
                 con.Close();
                 return retorno;
             }
-            catch (Exception e)
+            catch (Exception)
             {
                 if (con.State != ConnectionState.Closed) { con.Close(); }
                 if (repete < 3)
@@ -175,7 +175,7 @@ namespace Cubagem
 
                 con.Close();
             }
-            catch (Exception e)
+            catch (Exception)
             {
                 // A row that failed to parse may have left the result marked valid or partly filled.
                 medidas = new cubagemMedida();
@@ -226,7 +226,7 @@ namespace Cubagem
 
                 con.Close();
             }
-            catch (Exception e)
+            catch (Exception)
             {
                 if (con.State != ConnectionState.Closed) { con.Close(); }
                 if (repete < 3)
