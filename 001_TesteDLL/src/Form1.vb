@@ -24,7 +24,7 @@ Public Class Form1
     End Sub
 
     Private Sub btnMedida_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnMedida.Click
-        Dim med As New Cubagem.cubagemMedida
+        Dim med As Cubagem.cubagemMedida
         Using c As New Cubagem.cubagem
             med = c.requisitaMedidas()
         End Using

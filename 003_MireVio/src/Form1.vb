@@ -40,7 +40,7 @@ Public Class Form1
     ''' they held.
     ''' </summary>
     Private Sub btnMedida_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnMedida.Click
-        Dim Medida As New Cubagem.cubagemMedida
+        Dim Medida As Cubagem.cubagemMedida
         Using oCubagem As New Cubagem.cubagem
             Medida = oCubagem.requisitaMedidas()
         End Using
@@ -66,7 +66,7 @@ Public Class Form1
 
         lblIP.Text = strIPAddress
 
-        lblHost.Text = myHostEntry.HostName.ToString
+        lblHost.Text = myHostEntry.HostName
 
         txtMatricula.Focus()
     End Sub
